@@ -1,0 +1,4 @@
+Partial Public Class UserControls_TradeFinanceMenu
+    Inherits System.Web.UI.UserControl
+
+End Class
